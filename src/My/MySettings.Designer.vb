@@ -42,5 +42,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8790")>  _
+        Public Property ServerUrl() As String
+            Get
+                Return CType(Me("ServerUrl"),String)
+            End Get
+            Set
+                Me("ServerUrl") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.NORNENIA.My.MySettings
+            Get
+                Return Global.NORNENIA.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
