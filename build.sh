@@ -4,7 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete xvfb xauth gcc libx11-dev libxtst-dev sqlite3; do
+for p in mono-complete xvfb xauth gcc libx11-dev libxtst-dev sqlite3 xdotool; do
   dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then

@@ -19,6 +19,7 @@ Partial Public Class ProSetup
             ListBox4.Items.Clear()
             ListBox401.Items.Clear()
             ListBox402.Items.Clear()
+            ComboBox402.Items.Clear()
             BBAM.Rs = CreateObject("ADODB.Recordset")
 
             Select Case LOrder

@@ -30,6 +30,32 @@ Public Class App
         Main.Invoke(a)
     End Sub
 
+    ''' <summary>
+    ''' Runs a on the program's thread as a user's step, answering each message box it opens with
+    ''' answer; returns the boxes' texts, joined by "|", "" when none opened.
+    ''' </summary>
+    Public Shared Function Run(ByVal a As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
+        Dim texts As New List(Of String)
+        Dim r = Main.BeginInvoke(a)
+        Dim until As Date = Now.AddSeconds(30)
+        Do Until r.IsCompleted
+            If Now > until Then Throw New TimeoutException("the step did not end")
+            Dim box = UI(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible))
+            If box IsNot Nothing Then
+                texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                UI(Sub() box.DialogResult = answer)
+            End If
+            Thread.Sleep(50)
+        Loop
+        Main.EndInvoke(r)
+        Return String.Join("|", texts)
+    End Function
+
+    ''' <summary>The settings window, as the program's own code reaches it.</summary>
+    Public Shared Function Setup() As NORNENIA.ProSetup
+        Return UI(Function() NORNENIA.My.MyProject.Forms.ProSetup)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         UI(Sub() Main.Close())
     End Sub
