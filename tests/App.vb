@@ -10,7 +10,16 @@ Public Class App
     Public Shared Main As NORNENIA.NewMain
 
     Public Sub New()
-        Dim t As New Thread(Sub() NORNENIA.My.MyApplication.Main(New String() {}))
+        Start()
+    End Sub
+
+    ''' <summary>Starts the program; again after a test ended it.</summary>
+    Public Shared Sub Start()
+        Main = Nothing
+        Dim t As New Thread(Sub()
+                                AddHandler Application.ThreadException, Sub(s, e) Console.Error.WriteLine("CRASH " & e.Exception.ToString())
+                                NORNENIA.My.MyApplication.Main(New String() {})
+                            End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()

@@ -27,12 +27,13 @@ Public Class CaptureTests
     <Fact>
     Public Sub CaptureTakesThePositionAndColourOfALeftClick()
         SetupTests.Fresh()
-        Dim square = Patch(Drawing.Color.FromArgb(255, 128, 0), 900, 400)
+        Dim square = Patch(Drawing.Color.FromArgb(255, 128, 0), 1100, 400)
         Try
+            App.UI(Sub() App.Setup().Location = New Drawing.Point(400, 50))
             ClickAt(App.UI(Function() App.Setup().Button20.PointToScreen(New Drawing.Point(10, 10))))
             Assert.Equal({True, False, False}, App.UI(Function() {NORNENIA.My.MyProject.Forms.DoMouse.Visible, App.Setup().Visible, App.Main.Visible}))
-            ClickAt(New Drawing.Point(950, 450))
-            Assert.Equal(New Object() {False, True, True, "950", "450", "#FF8000"},
+            ClickAt(New Drawing.Point(1150, 450))
+            Assert.Equal(New Object() {False, True, True, "1150", "450", "#FF8000"},
                          App.UI(Function() New Object() {NORNENIA.My.MyProject.Forms.DoMouse.Visible, App.Setup().Visible, App.Main.Visible,
                                                          App.Setup().Label21.Text, App.Setup().Label22.Text, App.Setup().TextBox24.Text}))
         Finally

@@ -4,13 +4,14 @@ Imports NORNENIA.BBAM
 <Collection("App")>
 Public Class SetupTests
 
-    ''' <summary>Empties the database and opens the settings window from the main window's 设置.</summary>
+    ''' <summary>Empties the database and opens the settings window from the main window's 智能 设置.</summary>
     Friend Shared Sub Fresh()
         App.Run(Sub()
                     For Each t In {"BB_Clicks", "BB_MB"}
                         CreateObject("ADODB.Recordset").open("delete * from " & t, Conn, 1, 3)
                     Next
                     NORNENIA.My.MyProject.Forms.ProSetup.Close()
+                    App.Main.RadioButton203.Checked = True
                     App.Main.Button2.PerformClick()
                 End Sub)
     End Sub

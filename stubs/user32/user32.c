@@ -1,9 +1,11 @@
 /* Stand-in for the Windows DLLs user32 and gdi32, which this machine cannot have.
  * Only the calls the program makes, over X11 on the program's display (Xvfb here): the screen's
- * pixel colour with XGetImage, the mouse buttons and Ctrl with XQueryPointer.
+ * pixel colour with XGetImage, the mouse buttons and Ctrl with XQueryPointer, the pointer's moves
+ * and clicks with XWarpPointer and XTest.
  * No hotkey message can be delivered here: RegisterHotKey answers success and nothing more. */
 #include <X11/Xlib.h>
 #include <X11/Xutil.h>
+#include <X11/extensions/XTest.h>
 
 static Display *dpy;
 
@@ -86,4 +88,28 @@ int GetPixel(int hdc, int x, int y)
     p = XGetPixel(img, 0, 0);
     XDestroyImage(img);
     return (int)(((p & 0xFF) << 16) | (p & 0xFF00) | ((p >> 16) & 0xFF));
+}
+
+int SetCursorPos(int x, int y)
+{
+    Display *d = display();
+    if (!d)
+        return 0;
+    XWarpPointer(d, None, DefaultRootWindow(d), 0, 0, 0, 0, x, y);
+    XFlush(d);
+    return 1;
+}
+
+/* The button flags of Windows' mouse_event: left down 2, left up 4, right down 8, right up 16. */
+void mouse_event(int dwFlags, int dx, int dy, int dwData, int dwExtraInfo)
+{
+    Display *d = display();
+    (void)dx; (void)dy; (void)dwData; (void)dwExtraInfo;
+    if (!d)
+        return;
+    if (dwFlags & 0x02) XTestFakeButtonEvent(d, 1, True, CurrentTime);
+    if (dwFlags & 0x04) XTestFakeButtonEvent(d, 1, False, CurrentTime);
+    if (dwFlags & 0x08) XTestFakeButtonEvent(d, 3, True, CurrentTime);
+    if (dwFlags & 0x10) XTestFakeButtonEvent(d, 3, False, CurrentTime);
+    XFlush(d);
 }

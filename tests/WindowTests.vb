@@ -1,0 +1,94 @@
+Imports System.Reflection
+Imports System.Threading
+Imports NORNENIA.BBAM
+
+<Collection("App")>
+Public Class WindowTests
+
+    Private Shared Function Center(ByVal c As Func(Of Control)) As Drawing.Point
+        Return App.UI(Function() c().PointToScreen(New Drawing.Point(c().Width \ 2, c().Height \ 2)))
+    End Function
+
+    ''' <summary>A hotkey as Windows delivers it: WM_HOTKEY with its id, to the main window.</summary>
+    Private Shared Sub Hotkey(ByVal id As Integer)
+        App.Run(Sub()
+                    Dim m = Message.Create(App.Main.Handle, NORNENIA.NewMain.WM_HOTKEY, New IntPtr(id), IntPtr.Zero)
+                    GetType(NORNENIA.NewMain).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.Main, {m})
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HideAndBringBackFromTheTray()
+        CaptureTests.ClickAt(Center(Function() App.Main.PictureBox901))
+        Assert.False(App.UI(Function() App.Main.Visible))
+        Dim tray = Sub() GetType(NotifyIcon).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.Main.SysTary, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        App.Run(tray)
+        Assert.True(App.UI(Function() App.Main.Visible))
+        App.Run(tray)
+        Assert.False(App.UI(Function() App.Main.Visible))
+        App.Run(tray)
+    End Sub
+
+    <Fact>
+    Public Sub HoverImagesAndDraggingTheWindow()
+        CaptureTests.Mouse("mousemove", Center(Function() App.Main.PictureBox902).X, Center(Function() App.Main.PictureBox902).Y)
+        Assert.NotNull(App.UI(Function() App.Main.PictureBox902.Image))
+        CaptureTests.Mouse("mousemove", Center(Function() App.Main.PictureBox901).X, Center(Function() App.Main.PictureBox901).Y)
+        Assert.NotNull(App.UI(Function() App.Main.PictureBox901.Image))
+        Dim start = App.UI(Function() App.Main.Location)
+        Dim grip = App.UI(Function() App.Main.PointToScreen(New Drawing.Point(App.Main.ClientSize.Width - 15, App.Main.ClientSize.Height - 8)))
+        CaptureTests.Mouse("mousemove", grip.X, grip.Y)
+        Assert.Null(App.UI(Function() App.Main.PictureBox901.Image))
+        Assert.Null(App.UI(Function() App.Main.PictureBox902.Image))
+        CaptureTests.Mouse("mousedown", "1")
+        CaptureTests.Mouse("mousemove", grip.X + 40, grip.Y + 30)
+        CaptureTests.Mouse("mouseup", "1")
+        Assert.Equal(New Drawing.Point(start.X + 40, start.Y + 30), App.UI(Function() App.Main.Location))
+        App.UI(Sub() App.Main.Location = start)
+    End Sub
+
+    <Fact>
+    Public Sub HelpShowsNameVersionAndHotkeys()
+        App.Run(Sub() App.Main.Button4.PerformClick())
+        Dim text = App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Label1.Text)
+        Assert.Contains(uBver, text)
+        Assert.Contains("Ctrl+F8", text)
+        App.Run(Sub() NORNENIA.My.MyProject.Forms.aboutme.Button1.PerformClick())
+        Assert.False(App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub HotkeysStartStopHideShowAndHelp()
+        App.Run(Sub() App.Main.RadioButton202.Checked = True)
+        Hotkey(8)
+        Assert.Equal("停止", App.UI(Function() App.Main.Button1.Text))
+        Hotkey(8)
+        Assert.Equal("开始", App.UI(Function() App.Main.Button1.Text))
+        Hotkey(7)
+        Assert.False(App.UI(Function() App.Main.Visible))
+        Hotkey(7)
+        Assert.True(App.UI(Function() App.Main.Visible))
+        Hotkey(1)
+        Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Visible))
+        App.Run(Sub() NORNENIA.My.MyProject.Forms.aboutme.Close())
+    End Sub
+
+    <Fact>
+    Public Sub QuitAsksAndEndsOnlyOnYes()
+        CaptureTests.ClickAt(Center(Function() App.Main.PictureBox902))
+        Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.QuitNote.Visible))
+        App.Run(Sub() NORNENIA.My.MyProject.Forms.QuitNote.Button2.PerformClick())
+        Assert.False(App.UI(Function() NORNENIA.My.MyProject.Forms.QuitNote.Visible))
+        Assert.True(App.UI(Function() App.Main.Visible))
+        Dim main = App.Main
+        App.Run(Sub() NORNENIA.My.MyProject.Forms.QuitNote.Show())
+        App.Main.BeginInvoke(Sub() NORNENIA.My.MyProject.Forms.QuitNote.Button1.PerformClick())
+        Dim until = Now.AddSeconds(10)
+        Do Until main.IsDisposed OrElse Now > until
+            Thread.Sleep(100)
+        Loop
+        Assert.True(main.IsDisposed)
+        App.Start()
+    End Sub
+
+End Class
