@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # ./build.sh test   installs what this machine lacks, builds, and runs the tests under Xvfb.
-# ./build.sh start  installs, builds, and starts the program under Xvfb with its stand-ins.
+# ./build.sh start  installs, builds, and starts the program under Xvfb with its stand-ins, the
+#                   maker's web server among them on 127.0.0.1:8790 (the ServerUrl setting).
 set -euo pipefail
 cd "$(dirname "$0")"
 need=""
@@ -17,6 +18,9 @@ case "${1:-}" in
     xvfb-run -a -s "$screen" dotnet test tests/NORNENIA.Tests.vbproj ;;
   start)
     dotnet build src/NORNENIA.vbproj
+    dotnet build stubs/server/Server.vbproj
+    mono stubs/server/bin/Debug/net48/Server.exe 8790 stubs/server/www &
+    trap "kill $!" EXIT
     cd src/bin/Debug/net48
     xvfb-run -a -s "$screen" mono NORNENIA.exe ;;
   *)

@@ -16,6 +16,7 @@ Public Class App
     ''' <summary>Starts the program; again after a test ended it.</summary>
     Public Shared Sub Start()
         Main = Nothing
+        NORNENIA.My.MySettings.Default.ServerUrl = WebServer.Url
         Dim t As New Thread(Sub()
                                 AddHandler Application.ThreadException, Sub(s, e) Console.Error.WriteLine("CRASH " & e.Exception.ToString())
                                 NORNENIA.My.MyApplication.Main(New String() {})
@@ -64,6 +65,18 @@ Public Class App
     Public Shared Function Setup() As NORNENIA.ProSetup
         Return UI(Function() NORNENIA.My.MyProject.Forms.ProSetup)
     End Function
+
+    ''' <summary>Ends the program as its user would and starts it again.</summary>
+    Public Shared Sub Restart()
+        Dim old = Main
+        UI(Sub() old.Close())
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until old.IsDisposed OrElse Now > until
+            Thread.Sleep(100)
+        Loop
+        NORNENIA.BBAM.isInernet = 0
+        Start()
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         UI(Sub() Main.Close())

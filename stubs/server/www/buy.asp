@@ -1,0 +1,1 @@
+<html><body>buy</body></html>

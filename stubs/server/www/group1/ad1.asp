@@ -1,0 +1,1 @@
+<html><body>ad 1</body></html>

@@ -1,0 +1,1 @@
+<html><body>ad 2</body></html>

@@ -1,0 +1,1 @@
+<html><body>ad 3</body></html>

@@ -1,0 +1,1 @@
+<html><body>message</body></html>

@@ -1,0 +1,1 @@
+<html><body>download</body></html>
