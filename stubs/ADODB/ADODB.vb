@@ -18,10 +18,6 @@ Namespace ADODB
             Db.Open()
         End Sub
 
-        Public Sub Close()
-            Db.Close()
-        End Sub
-
         Friend Function NewCommand(ByVal sql As String, ByVal values As Object()) As SqliteCommand
             ' Jet takes "delete * from"; SQLite only "delete from".
             sql = Regex.Replace(sql, "^\s*delete\s+\*\s+from", "delete from", RegexOptions.IgnoreCase)
