@@ -58,14 +58,17 @@ Public Class SetupTests
     Public Sub NewActionIsListedAndSavedBy修改()
         Fresh()
         Dim id = NewAction("a1")
-        Assert.Equal("cksa1", App.UI(Function() App.Setup().ListBox4.Items(0)))
+        NewAction("a2")
+        Assert.Equal({"cksa2", "cksa1"}, App.UI(Function() App.Setup().ListBox4.Items.Cast(Of String).ToArray()))
         Assert.Equal("", App.Run(Sub()
-                                     App.Setup().TextBox13.Text = "a2"
+                                     App.Setup().ListBox4.SelectedIndex = 1
+                                     App.Setup().TextBox13.Text = "a3"
                                      App.Setup().TextBox11.Text = "7"
                                      App.Setup().Button32.PerformClick()
                                  End Sub))
-        Assert.Equal({"a2"}, Query("Select * From BB_Clicks where ClickID='" & id & "'", "clickName"))
-        Assert.Equal({"7"}, Query("Select * From BB_Clicks", "x1"))
+        Assert.Equal({"a3"}, Query("Select * From BB_Clicks where ClickID='" & id & "'", "clickName"))
+        Assert.Equal({"0", "7"}, Query("Select * From BB_Clicks order by id desc", "x1"))
+        Assert.Equal(1, App.UI(Function() App.Setup().ListBox4.SelectedIndex))
     End Sub
 
     <Fact>
