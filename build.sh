@@ -20,7 +20,8 @@ case "${1:-}" in
     dotnet build src/NORNENIA.vbproj
     dotnet build stubs/server/Server.vbproj
     mono stubs/server/bin/Debug/net48/Server.exe 8790 stubs/server/www &
-    trap "kill $!" EXIT
+    server=$!
+    trap 'kill $server 2>/dev/null' EXIT
     cd src/bin/Debug/net48
     xvfb-run -a -s "$screen" mono NORNENIA.exe ;;
   *)
