@@ -36,6 +36,9 @@ Public Class CaptureTests
             Assert.Equal(New Object() {False, True, True, "1150", "450", "#FF8000"},
                          App.UI(Function() New Object() {NORNENIA.My.MyProject.Forms.DoMouse.Visible, App.Setup().Visible, App.Main.Visible,
                                                          App.Setup().Label21.Text, App.Setup().Label22.Text, App.Setup().TextBox24.Text}))
+            App.Run(Sub() App.Setup().Button35.PerformClick())
+            Assert.Equal(New Object() {"1150", "450", "#FF8000", Drawing.Color.FromArgb(255, 128, 0).ToArgb},
+                         App.UI(Function() New Object() {App.Setup().TextBox31.Text, App.Setup().TextBox32.Text, App.Setup().TextBox33.Text, App.Setup().TextBox33.BackColor.ToArgb}))
         Finally
             App.UI(Sub() square.Close())
         End Try

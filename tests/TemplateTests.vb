@@ -23,7 +23,7 @@ Public Class TemplateTests
     End Function
 
     <Fact>
-    Public Sub TemplateOfTwoActionsIsSavedInUseAndSelectedOnReopening()
+    Public Sub TemplateOfTwoActionsIsSavedInUseSelectedOnReopeningAndEdited()
         SetupTests.Fresh()
         Dim a1 = SetupTests.NewAction("a1")
         Dim a2 = SetupTests.NewAction("a2")
@@ -36,6 +36,12 @@ Public Class TemplateTests
                 End Sub)
         Assert.Equal("t1", Selected())
         Assert.Equal(2, App.UI(Function() App.Setup().ListBox3.Items.Count))
+        App.Run(Sub()
+                    App.Setup().ListBox3.SelectedIndex = 0
+                    App.Setup().Button22.PerformClick()
+                    App.Setup().Button23.PerformClick()
+                End Sub)
+        Assert.Single(SetupTests.Query("Select * From BB_MB", "ClicksID")(0).Split(","c))
     End Sub
 
     <Fact>
