@@ -6,14 +6,21 @@ Public Class SetupTests
 
     ''' <summary>Empties the database and opens the settings window from the main window's 智能 设置.</summary>
     Friend Shared Sub Fresh()
+        Empty()
         App.Run(Sub()
-                    For Each t In {"BB_Clicks", "BB_MB"}
-                        CreateObject("ADODB.Recordset").open("delete * from " & t, Conn, 1, 3)
-                    Next
                     NORNENIA.My.MyProject.Forms.ProSetup.Close()
                     App.Main.RadioButton203.Checked = True
                     App.Main.Button2.PerformClick()
                 End Sub)
+    End Sub
+
+    ''' <summary>Empties both tables through the program's connection.</summary>
+    Friend Shared Sub Empty()
+        App.UI(Sub()
+                   For Each t In {"BB_Clicks", "BB_MB"}
+                       CreateObject("ADODB.Recordset").open("delete * from " & t, Conn, 1, 3)
+                   Next
+               End Sub)
     End Sub
 
     ''' <summary>Makes an action through the editor and 新建; returns its ClickID.</summary>

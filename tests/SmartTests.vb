@@ -48,11 +48,7 @@ Public Class SmartTests
 
     Private Shared Sub Clean()
         ids.Clear()
-        App.UI(Sub()
-                   For Each t In {"BB_Clicks", "BB_MB"}
-                       CreateObject("ADODB.Recordset").open("delete * from " & t, Conn, 1, 3)
-                   Next
-               End Sub)
+        SetupTests.Empty()
     End Sub
 
     <Fact>
