@@ -9,12 +9,10 @@ Public Class WindowTests
         Return App.UI(Function() c().PointToScreen(New Drawing.Point(c().Width \ 2, c().Height \ 2)))
     End Function
 
-    ''' <summary>A hotkey as Windows delivers it: WM_HOTKEY with its id, to the main window.</summary>
-    Private Shared Sub Hotkey(ByVal id As Integer)
-        App.Run(Sub()
-                    Dim m = Message.Create(App.Main.Handle, NORNENIA.NewMain.WM_HOTKEY, New IntPtr(id), IntPtr.Zero)
-                    GetType(NORNENIA.NewMain).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.Main, {m})
-                End Sub)
+    ''' <summary>A hotkey pressed on the program's display.</summary>
+    Private Shared Sub Hotkey(ByVal keys As String)
+        Process.Start("xdotool", "key " & keys).WaitForExit()
+        Thread.Sleep(500)
     End Sub
 
     <Fact>
@@ -58,19 +56,24 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub HotkeysStartStopHideShowAndHelp()
+    Public Sub HotkeysStartStopHideShowHelpAndCapture()
         App.Run(Sub() App.Main.RadioButton202.Checked = True)
-        Hotkey(8)
+        Hotkey("ctrl+F8")
         Assert.Equal("停止", App.UI(Function() App.Main.Button1.Text))
-        Hotkey(8)
+        Hotkey("ctrl+F8")
         Assert.Equal("开始", App.UI(Function() App.Main.Button1.Text))
-        Hotkey(7)
+        Hotkey("ctrl+F7")
         Assert.False(App.UI(Function() App.Main.Visible))
-        Hotkey(7)
+        Hotkey("ctrl+F7")
         Assert.True(App.UI(Function() App.Main.Visible))
-        Hotkey(1)
+        Hotkey("ctrl+F1")
         Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Visible))
         App.Run(Sub() NORNENIA.My.MyProject.Forms.aboutme.Close())
+        SetupTests.Fresh()
+        Hotkey("ctrl+F9")
+        Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.DoMouse.Visible))
+        CaptureTests.ClickAt(New Drawing.Point(1150, 450))
+        Assert.Equal("1150", App.UI(Function() App.Setup().Label21.Text))
     End Sub
 
     <Fact>

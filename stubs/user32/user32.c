@@ -1,11 +1,15 @@
 /* Stand-in for the Windows DLLs user32 and gdi32, which this machine cannot have.
  * Only the calls the program makes, over X11 on the program's display (Xvfb here): the screen's
  * pixel colour with XGetImage, the mouse buttons and Ctrl with XQueryPointer, the pointer's moves
- * and clicks with XWarpPointer and XTest.
- * No hotkey message can be delivered here: RegisterHotKey answers success and nothing more. */
+ * and clicks with XWarpPointer and XTest, and the hotkeys: RegisterHotKey grabs its key on the
+ * display for a thread of its own, which posts WM_HOTKEY to the window when the key is pressed
+ * (as Mono's Windows Forms takes a posted message: an X ClientMessage "_SWF_PostMessageAtom"). */
 #include <X11/Xlib.h>
 #include <X11/Xutil.h>
+#include <X11/keysym.h>
 #include <X11/extensions/XTest.h>
+#include <poll.h>
+#include <pthread.h>
 
 static Display *dpy;
 
@@ -47,16 +51,108 @@ int GetAsyncKeyState(int vKey)
     return (short)result;
 }
 
+/* The hotkeys, grabbed on a display connection of their own that only hotkey_loop reads;
+ * the lock keeps the calls on it to one thread at a time. */
+#define WM_HOTKEY 0x312
+static struct { long hwnd; int id, vk, mods, used; KeyCode code; unsigned int mask; } hotkeys[32];
+static Display *hk;
+static pthread_mutex_t hk_lock = PTHREAD_MUTEX_INITIALIZER;
+
+/* The key with Lock and NumLock off or on, as a hand may have them. */
+static void grab(int i, int on)
+{
+    unsigned int locks[] = { 0, LockMask, Mod2Mask, LockMask | Mod2Mask };
+    int k;
+    for (k = 0; k < 4; k++) {
+        if (on)
+            XGrabKey(hk, hotkeys[i].code, hotkeys[i].mask | locks[k], DefaultRootWindow(hk), False, GrabModeAsync, GrabModeAsync);
+        else
+            XUngrabKey(hk, hotkeys[i].code, hotkeys[i].mask | locks[k], DefaultRootWindow(hk));
+    }
+    XSync(hk, False);
+}
+
+/* WM_HOTKEY, posted to the registered window: wParam the id, lParam the modifiers and the key. */
+static void post(int i)
+{
+    XEvent ev = { 0 };
+    ev.xclient.type = ClientMessage;
+    ev.xclient.window = hotkeys[i].hwnd;
+    ev.xclient.message_type = XInternAtom(hk, "_SWF_PostMessageAtom", False);
+    ev.xclient.format = 32;
+    ev.xclient.data.l[0] = hotkeys[i].hwnd;
+    ev.xclient.data.l[1] = WM_HOTKEY;
+    ev.xclient.data.l[2] = hotkeys[i].id;
+    ev.xclient.data.l[3] = hotkeys[i].mods | (hotkeys[i].vk << 16);
+    XSendEvent(hk, hotkeys[i].hwnd, False, NoEventMask, &ev);
+    XFlush(hk);
+}
+
+static void *hotkey_loop(void *arg)
+{
+    struct pollfd p = { ConnectionNumber(hk), POLLIN, 0 };
+    XEvent ev;
+    unsigned int mask;
+    int i;
+    (void)arg;
+    for (;;) {
+        poll(&p, 1, 200);
+        pthread_mutex_lock(&hk_lock);
+        while (XPending(hk)) {
+            XNextEvent(hk, &ev);
+            if (ev.type != KeyPress)
+                continue;
+            mask = ev.xkey.state & (ShiftMask | ControlMask | Mod1Mask | Mod4Mask);
+            for (i = 0; i < 32; i++)
+                if (hotkeys[i].used && hotkeys[i].code == ev.xkey.keycode && hotkeys[i].mask == mask)
+                    post(i);
+        }
+        pthread_mutex_unlock(&hk_lock);
+    }
+    return NULL;
+}
+
+/* Modifiers: MOD_ALT 1, MOD_CONTROL 2, MOD_SHIFT 4, MOD_WIN 8. Keys: VK_F1 (0x70) to VK_F12. */
 int RegisterHotKey(void *hwnd, int id, int fsModifiers, int vk)
 {
-    (void)hwnd; (void)id; (void)fsModifiers; (void)vk;
-    return 1;
+    pthread_t t;
+    int i, result = 0;
+
+    if (vk < 0x70 || vk > 0x7B)
+        return 0;
+    pthread_mutex_lock(&hk_lock);
+    if (!hk && (hk = XOpenDisplay(NULL)) != NULL)
+        pthread_create(&t, NULL, hotkey_loop, NULL);
+    for (i = 0; hk && i < 32 && !result; i++) {
+        if (hotkeys[i].used)
+            continue;
+        hotkeys[i].hwnd = (long)hwnd;
+        hotkeys[i].id = id;
+        hotkeys[i].vk = vk;
+        hotkeys[i].mods = fsModifiers;
+        hotkeys[i].code = XKeysymToKeycode(hk, XK_F1 + (vk - 0x70));
+        hotkeys[i].mask = (fsModifiers & 1 ? Mod1Mask : 0) | (fsModifiers & 2 ? ControlMask : 0)
+                          | (fsModifiers & 4 ? ShiftMask : 0) | (fsModifiers & 8 ? Mod4Mask : 0);
+        hotkeys[i].used = 1;
+        grab(i, 1);
+        result = 1;
+    }
+    pthread_mutex_unlock(&hk_lock);
+    return result;
 }
 
 int UnregisterHotKey(void *hwnd, int id)
 {
-    (void)hwnd; (void)id;
-    return 1;
+    int i, result = 0;
+    pthread_mutex_lock(&hk_lock);
+    for (i = 0; i < 32; i++)
+        if (hotkeys[i].used && hotkeys[i].hwnd == (long)hwnd && hotkeys[i].id == id) {
+            grab(i, 0);
+            hotkeys[i].used = 0;
+            result = 1;
+        }
+    pthread_mutex_unlock(&hk_lock);
+    return result;
 }
 
 /* One device context: the whole screen. */
