@@ -6,7 +6,7 @@ Public Class SmartTests
     Private Shared ids As New List(Of String)
 
     ''' <summary>Stores an action in BB_Clicks as ProSetup would; checks are (x, y, colour) triples.</summary>
-    Private Shared Sub Act(ByVal x1 As Integer, ByVal y1 As Integer, Optional ByVal nexttime As Integer = 2, Optional ByVal actiontype As Integer = 1,
+    Private Shared Sub Act(ByVal x1 As Integer, ByVal y1 As Integer, Optional ByVal nexttime As Integer = 2, Optional ByVal actiontype As Integer = 0,
                            Optional ByVal clickTimes As Integer = 0, Optional ByVal isclear As Integer = 0, Optional ByVal ismove As Integer = 0,
                            Optional ByVal ym As Integer = 0, Optional ByVal allColor As Integer = 0, Optional ByVal checks As Object() = Nothing)
         ids.Add("s" & ids.Count)
@@ -52,14 +52,37 @@ Public Class SmartTests
     End Sub
 
     <Fact>
+    Public Sub ActionAndTemplateMadeInSettingsClickAtTheActionsPointOnItsInterval()
+        SetupTests.Fresh()
+        Dim a = Target.Open(500, 400)
+        Try
+            App.UI(Sub()
+                       App.Setup().TextBox11.Text = "550"
+                       App.Setup().TextBox12.Text = "450"
+                   End Sub)
+            SetupTests.NewAction("a1")
+            Assert.Equal("", TemplateTests.NewTemplate("t1", 0))
+            App.Run(Sub()
+                        App.Setup().Close()
+                        App.Main.RadioButton203.Checked = True
+                    End Sub)
+            ClickTests.RunFor(2500)
+            Dim at As New Drawing.Point(50, 50)
+            Assert.Equal({at, at}, App.UI(Function() a.Downs.Select(Function(d) d.Item2).ToArray()))
+        Finally
+            a.Shut()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TimeAndColourActionsClickAtTheirPointsWhenTheirRulesHold()
         Clean()
         Dim a = Target.Open(700, 400)
         Dim b = Target.Open(900, 400)
         Dim green = Target.Open(1100, 400, Drawing.Color.FromArgb(0, 200, 0))
         Try
-            Act(750, 450, nexttime:=5)
-            Act(950, 450, nexttime:=5, actiontype:=0, checks:={1150, 450, "#00C800"})
+            Act(750, 450, nexttime:=5, actiontype:=1)
+            Act(950, 450, nexttime:=5, checks:={1150, 450, "#00C800"})
             RunSmart(1300)
             Assert.Equal({2, 2}, {a.Count(MouseButtons.Left), b.Count(MouseButtons.Left)})
             green.Shut()
@@ -78,9 +101,9 @@ Public Class SmartTests
         Dim a = Target.Open(700, 400)
         Dim green = Target.Open(1100, 400, Drawing.Color.FromArgb(0, 200, 0))
         Try
-            Act(750, 450, actiontype:=0, allColor:=0, checks:={1150, 450, "#00C800", 1150, 450, "#0000FF"})
-            Act(760, 460, actiontype:=0, allColor:=1, checks:={1150, 450, "#00C800", 1150, 450, "#0000FF"})
-            Act(770, 470, actiontype:=0, allColor:=1, checks:={1150, 450, "#00C800", 1160, 460, "#00C800"})
+            Act(750, 450, allColor:=0, checks:={1150, 450, "#00C800", 1150, 450, "#0000FF"})
+            Act(760, 460, allColor:=1, checks:={1150, 450, "#00C800", 1150, 450, "#0000FF"})
+            Act(770, 470, allColor:=1, checks:={1150, 450, "#00C800", 1160, 460, "#00C800"})
             RunSmart(700)
             Dim where = App.UI(Function() a.Downs.Select(Function(d) d.Item2.X).Distinct().OrderBy(Function(x) x).ToArray())
             Assert.Equal({50, 70}, where)
