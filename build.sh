@@ -5,7 +5,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=""
-for p in mono-complete xvfb xauth gcc libx11-dev libxtst-dev sqlite3 xdotool; do
+for p in mono-complete xvfb xauth gcc libx11-dev libxtst-dev sqlite3 xdotool fonts-wqy-zenhei trayer; do
   dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"
 done
 if [ -n "$need" ]; then
@@ -13,9 +13,11 @@ if [ -n "$need" ]; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
 screen="-screen 0 1366x768x24"
+# trayer is the system tray the tray icon docks into, at the screen's bottom left corner.
+tray='trayer --edge bottom --align left --height 26 & t=$!; sleep 1; "$@"; r=$?; kill $t; exit $r'
 case "${1:-}" in
   test)
-    xvfb-run -a -s "$screen" dotnet test tests/NORNENIA.Tests.vbproj ;;
+    xvfb-run -a -s "$screen" sh -c "$tray" - dotnet test tests/NORNENIA.Tests.vbproj ;;
   start)
     dotnet build src/NORNENIA.vbproj
     dotnet build stubs/server/Server.vbproj
@@ -23,7 +25,7 @@ case "${1:-}" in
     server=$!
     trap 'kill $server 2>/dev/null' EXIT
     cd src/bin/Debug/net48
-    xvfb-run -a -s "$screen" mono NORNENIA.exe ;;
+    xvfb-run -a -s "$screen" sh -c "$tray" - mono NORNENIA.exe ;;
   *)
     echo "usage: $0 test|start" >&2; exit 2 ;;
 esac

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Threading
 Imports NORNENIA.BBAM
 
@@ -19,12 +18,14 @@ Public Class WindowTests
     Public Sub HideAndBringBackFromTheTray()
         CaptureTests.ClickAt(Center(Function() App.Main.PictureBox901))
         Assert.False(App.UI(Function() App.Main.Visible))
-        Dim tray = Sub() GetType(NotifyIcon).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App.Main.SysTary, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-        App.Run(tray)
+        ' The icon docks first in the tray (trayer, started by build.sh) at the screen's bottom left.
+        Dim icon As New Drawing.Point(13, Screen.PrimaryScreen.Bounds.Height - 13)
+        CaptureTests.ClickAt(icon)
         Assert.True(App.UI(Function() App.Main.Visible))
-        App.Run(tray)
+        CaptureTests.ClickAt(icon)
         Assert.False(App.UI(Function() App.Main.Visible))
-        App.Run(tray)
+        CaptureTests.ClickAt(icon)
+        Assert.True(App.UI(Function() App.Main.Visible))
     End Sub
 
     <Fact>
