@@ -3,15 +3,15 @@ Imports System.Threading
 <Collection("App")>
 Public Class CaptureTests
 
-    Friend Shared Sub Mouse(ByVal ParamArray args() As String)
+    Friend Shared Sub Xdotool(ByVal ParamArray args() As String)
         Process.Start("xdotool", String.Join(" ", args)).WaitForExit()
         Thread.Sleep(300)
     End Sub
 
     Friend Shared Sub ClickAt(ByVal p As Drawing.Point)
-        Mouse("mousemove", p.X, p.Y)
-        Mouse("mousedown", "1")
-        Mouse("mouseup", "1")
+        Xdotool("mousemove", p.X, p.Y)
+        Xdotool("mousedown", "1")
+        Xdotool("mouseup", "1")
     End Sub
 
     ''' <summary>A window of the test's own, of one colour, at a place on the screen.</summary>

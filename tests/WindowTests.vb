@@ -8,12 +8,6 @@ Public Class WindowTests
         Return App.UI(Function() c().PointToScreen(New Drawing.Point(c().Width \ 2, c().Height \ 2)))
     End Function
 
-    ''' <summary>A hotkey pressed on the program's display.</summary>
-    Private Shared Sub Hotkey(ByVal keys As String)
-        Process.Start("xdotool", "key " & keys).WaitForExit()
-        Thread.Sleep(500)
-    End Sub
-
     <Fact>
     Public Sub HideAndBringBackFromTheTray()
         CaptureTests.ClickAt(Center(Function() App.Main.PictureBox901))
@@ -30,18 +24,18 @@ Public Class WindowTests
 
     <Fact>
     Public Sub HoverImagesAndDraggingTheWindow()
-        CaptureTests.Mouse("mousemove", Center(Function() App.Main.PictureBox902).X, Center(Function() App.Main.PictureBox902).Y)
+        CaptureTests.Xdotool("mousemove", Center(Function() App.Main.PictureBox902).X, Center(Function() App.Main.PictureBox902).Y)
         Assert.NotNull(App.UI(Function() App.Main.PictureBox902.Image))
-        CaptureTests.Mouse("mousemove", Center(Function() App.Main.PictureBox901).X, Center(Function() App.Main.PictureBox901).Y)
+        CaptureTests.Xdotool("mousemove", Center(Function() App.Main.PictureBox901).X, Center(Function() App.Main.PictureBox901).Y)
         Assert.NotNull(App.UI(Function() App.Main.PictureBox901.Image))
         Dim start = App.UI(Function() App.Main.Location)
         Dim grip = App.UI(Function() App.Main.PointToScreen(New Drawing.Point(App.Main.ClientSize.Width - 15, App.Main.ClientSize.Height - 8)))
-        CaptureTests.Mouse("mousemove", grip.X, grip.Y)
+        CaptureTests.Xdotool("mousemove", grip.X, grip.Y)
         Assert.Null(App.UI(Function() App.Main.PictureBox901.Image))
         Assert.Null(App.UI(Function() App.Main.PictureBox902.Image))
-        CaptureTests.Mouse("mousedown", "1")
-        CaptureTests.Mouse("mousemove", grip.X + 40, grip.Y + 30)
-        CaptureTests.Mouse("mouseup", "1")
+        CaptureTests.Xdotool("mousedown", "1")
+        CaptureTests.Xdotool("mousemove", grip.X + 40, grip.Y + 30)
+        CaptureTests.Xdotool("mouseup", "1")
         Assert.Equal(New Drawing.Point(start.X + 40, start.Y + 30), App.UI(Function() App.Main.Location))
         App.UI(Sub() App.Main.Location = start)
     End Sub
@@ -59,19 +53,19 @@ Public Class WindowTests
     <Fact>
     Public Sub HotkeysStartStopHideShowHelpAndCapture()
         App.Run(Sub() App.Main.RadioButton202.Checked = True)
-        Hotkey("ctrl+F8")
+        CaptureTests.Xdotool("key", "ctrl+F8")
         Assert.Equal("停止", App.UI(Function() App.Main.Button1.Text))
-        Hotkey("ctrl+F8")
+        CaptureTests.Xdotool("key", "ctrl+F8")
         Assert.Equal("开始", App.UI(Function() App.Main.Button1.Text))
-        Hotkey("ctrl+F7")
+        CaptureTests.Xdotool("key", "ctrl+F7")
         Assert.False(App.UI(Function() App.Main.Visible))
-        Hotkey("ctrl+F7")
+        CaptureTests.Xdotool("key", "ctrl+F7")
         Assert.True(App.UI(Function() App.Main.Visible))
-        Hotkey("ctrl+F1")
+        CaptureTests.Xdotool("key", "ctrl+F1")
         Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Visible))
         App.Run(Sub() NORNENIA.My.MyProject.Forms.aboutme.Close())
         SetupTests.Fresh()
-        Hotkey("ctrl+F9")
+        CaptureTests.Xdotool("key", "ctrl+F9")
         Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.DoMouse.Visible))
         CaptureTests.ClickAt(New Drawing.Point(1150, 450))
         Assert.Equal("1150", App.UI(Function() App.Setup().Label21.Text))
