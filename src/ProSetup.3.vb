@@ -32,7 +32,7 @@ Partial Public Class ProSetup
                     BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by clickName desc"
                     ComboBox403.Text = "名称"
                 Case 2
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by ClickSub and clickName desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by ClickSub desc, clickName desc"
                     ComboBox403.Text = "小类"
                 Case 3
                     BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by ClickClass desc"

@@ -24,14 +24,14 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>Makes an action through the editor and 新建; returns its ClickID.</summary>
-    Friend Shared Function NewAction(ByVal name As String, Optional ByVal city As String = "c", Optional ByVal interval As String = "10") As String
+    Friend Shared Function NewAction(ByVal name As String, Optional ByVal city As String = "c", Optional ByVal interval As String = "10", Optional ByVal clickSub As String = "s") As String
         Thread.Sleep(1100) ' ids come from the clock, one a second
         App.Run(Sub()
                     Dim s = App.Setup()
                     s.TextBox13.Text = name
                     s.TextBox19.Text = city
                     s.TextBox20.Text = "k"
-                    s.TextBox21.Text = "s"
+                    s.TextBox21.Text = clickSub
                     s.TextBox61.Text = interval
                     s.Button31.PerformClick()
                 End Sub)
@@ -100,15 +100,16 @@ Public Class SetupTests
     Public Sub SortOrdersOfTheActionList()
         Fresh()
         NewAction("m", "2")
-        NewAction("z", "1")
-        NewAction("a", "3")
+        NewAction("z", "1", clickSub:="u")
+        NewAction("a", "3", clickSub:="t")
         Dim order = Function(o As String) App.UI(Function()
                                                      App.Setup().ComboBox403.Text = o
                                                      Return App.Setup().ListBox4.Items.Cast(Of String).ToArray()
                                                  End Function)
-        Assert.Equal({"1ksz", "2ksm", "3ksa"}, order("名称"))
-        Assert.Equal({"3ksa", "2ksm", "1ksz"}, order("地区"))
-        Assert.Equal({"3ksa", "1ksz", "2ksm"}, order("最新"))
+        Assert.Equal({"1kuz", "2ksm", "3kta"}, order("名称"))
+        Assert.Equal({"3kta", "2ksm", "1kuz"}, order("地区"))
+        Assert.Equal({"1kuz", "3kta", "2ksm"}, order("小类"))
+        Assert.Equal({"3kta", "1kuz", "2ksm"}, order("最新"))
     End Sub
 
     <Fact>
