@@ -50,7 +50,8 @@ Public Class TemplateTests
         SetupTests.NewAction("a1")
         NewTemplate("t1", 0)
         Assert.Equal("命名重复", NewTemplate("t1", 0))
-        Assert.Single(SetupTests.Query("Select * From BB_MB", "id"))
+        Assert.Equal({"1"}, SetupTests.Query("Select * From BB_MB", "inused"))
+        Assert.Equal("保存", App.UI(Function() App.Setup().Button11.Text))
     End Sub
 
     <Fact>
