@@ -41,6 +41,7 @@ Partial Public Class ProSetup
         a.open(BBAM.Sql, BBAM.Conn, 1, 3)
         If Not a.eof Then
             MsgBox("命名重复")
+            a.close()
             Exit Sub
         End If
         a.close()
@@ -126,6 +127,10 @@ Partial Public Class ProSetup
                     Exit Sub
                 End If
                 If IsNumeric(TextBox11.Text) = False Or TextBox11.Text = "" Then
+                    MsgBox("不能为空，而且必须是数字")
+                    Exit Sub
+                End If
+                If IsNumeric(TextBox61.Text) = False Or TextBox61.Text = "" Then
                     MsgBox("不能为空，而且必须是数字")
                     Exit Sub
                 End If
@@ -224,8 +229,8 @@ Partial Public Class ProSetup
                                 BBAM.dClickName & "," & _
                                 BBAM.disClear & "," & _
                             BBAM.dIsAllColor & "," & _
-                            BBAM.dMouseRL & "," & _
-                            BBAM.dMouseSD & "," & _
+                            BBAM.cMouseRL & "," & _
+                            BBAM.cMouseSD & "," & _
                             BBAM.dCity & "," & _
                             BBAM.ScreenR & "," & _
                             BBAM.MyOsVer & "," & _
@@ -255,6 +260,7 @@ Partial Public Class ProSetup
                 ListBox4.SelectedItem = ListBox4.Items(k)
             End If
         End If
+        clickconn.close()
         clickconn = Nothing
     End Sub
 

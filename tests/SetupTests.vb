@@ -91,6 +91,7 @@ Public Class SetupTests
         Assert.Contains("含有非法字符", edit("b;", "10"))
         Assert.Equal("命名重复", edit("a1", "10"))
         Assert.Equal("间隔时间必须大于1秒小于3600秒(60分钟)", edit("b", "36001"))
+        Assert.EndsWith("|不能为空，而且必须是数字", edit("b", "x"))
         Assert.Equal({"a2", "a1"}, Query("Select * From BB_Clicks order by id desc", "clickName"))
         Assert.Equal("", edit("b", "36000"))
         Assert.Equal({"b", "a1"}, Query("Select * From BB_Clicks order by id desc", "clickName"))
