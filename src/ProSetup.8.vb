@@ -110,17 +110,16 @@ Partial Public Class ProSetup
                 TextBox33.Text = dColor1
                 TextBox43.Text = dColor2
                 TextBox53.Text = dColor3
-                ' FromHtml throws on text it cannot parse. The Catch then skips the remaining
-                ' steps, so CheckBox61, Label101 and cClickId keep the previous click's values
-                ' while the earlier fields already show the new one.
+                If disClear = 1 Then CheckBox61.Checked = True Else CheckBox61.Checked = False
+                Label101.Text = ListBox401.Text
+                ' cClickId changes only after a row has been loaded; with no matching row it keeps
+                ' the previous click.
+                cClickId = Label101.Text
+                ' FromHtml throws on text it cannot parse. The Catch then skips only the colour
+                ' boxes' backgrounds and the close, as every field already shows the new click.
                 TextBox33.BackColor = ColorTranslator.FromHtml(dColor1)
                 TextBox43.BackColor = ColorTranslator.FromHtml(dColor2)
                 TextBox53.BackColor = ColorTranslator.FromHtml(dColor3)
-                If disClear = 1 Then CheckBox61.Checked = True Else CheckBox61.Checked = False
-                Label101.Text = ListBox401.Text
-                ' cClickId changes only after a row has been loaded in full; with no matching row
-                ' it keeps the previous click.
-                cClickId = Label101.Text
             Else
 
             End If

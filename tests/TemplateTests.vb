@@ -26,6 +26,7 @@ Public Class TemplateTests
     Public Sub TemplateOfTwoActionsIsSavedInUseSelectedOnReopeningAndEdited()
         SetupTests.Fresh()
         Dim a1 = SetupTests.NewAction("a1")
+        App.UI(Sub() App.Setup().TextBox33.Text = "zz") ' a colour typed that is no colour
         Dim a2 = SetupTests.NewAction("a2")
         Assert.Equal("", NewTemplate("t1", 0, 1))
         Assert.Equal({"1"}, SetupTests.Query("Select * From BB_MB where mName='t1'", "inused"))
@@ -36,6 +37,12 @@ Public Class TemplateTests
                 End Sub)
         Assert.Equal("t1", Selected())
         Assert.Equal(2, App.UI(Function() App.Setup().ListBox3.Items.Count))
+        Dim shown = Function(id As String) App.UI(Function()
+                                                      App.Setup().ListBox3.SelectedIndex = -1
+                                                      App.Setup().ListBox3.SelectedIndex = App.Setup().ListBox301.Items.IndexOf(id)
+                                                      Return App.Setup().Label101.Text
+                                                  End Function)
+        Assert.Equal({a1, a2}, {shown(a1), shown(a2)})
         App.Run(Sub()
                     App.Setup().ListBox3.SelectedIndex = 0
                     App.Setup().Button22.PerformClick()
