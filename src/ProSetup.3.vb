@@ -231,7 +231,7 @@ Partial Public Class ProSetup
         ' shows as "#FF0000".
         TextBox24.BackColor = System.Drawing.ColorTranslator.FromWin32(intcolor)
         Me.TextBox24.Text = System.Drawing.ColorTranslator.ToHtml(TextBox24.BackColor)
-        BBAM.DeleteDC(hDC)
+        BBAM.ReleaseDC(intnum, hDC)
         Dim iM1, iM2, iCtrl As Integer
         Dim i1, i2, i3 As Long
         iM1 = 1 : iM2 = 2 : iCtrl = 17

@@ -280,7 +280,7 @@ Partial Public Class ProSetup
     ''' <summary>
     ''' h counts ticks across calls. Enabled is cleared only after cNet returns, so a throwing cNet
     ''' leaves the timer running to retry. After 5 failed ticks it stops without sending, and h is
-    ''' not reset, so it stays at 5 or more.
+    ''' reset, so the next publish tries again.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim UpStr As String, re
@@ -292,7 +292,7 @@ Partial Public Class ProSetup
                 Timer2.Enabled = False
                 h = 0
             Else
-
+                h = 0
                 Timer2.Enabled = False
             End If
 
@@ -302,7 +302,7 @@ Partial Public Class ProSetup
     End Sub
     ''' <summary>
     ''' Same retry rule as Timer2_Tick, counted in the field i: at most 4 send attempts, then it
-    ''' stops with i left at 5 or more.
+    ''' stops and i is reset.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Dim UpStr As String, re
@@ -315,7 +315,7 @@ Partial Public Class ProSetup
                 Timer3.Enabled = False
                 i = 0
             Else
-
+                i = 0
                 Timer3.Enabled = False
             End If
 

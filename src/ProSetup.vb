@@ -171,7 +171,7 @@ Partial Public Class ProSetup
     Private tim As Long '時間
     Public CfgPath As String
 
-    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Long) As Integer
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Integer
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
     Private Declare Function GetForegroundWindow Lib "user32" () As Integer
     Private Declare Function GetWindow Lib "user32" (ByVal hwnd As Integer, ByVal wCmd As Integer) As Integer

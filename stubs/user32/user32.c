@@ -162,8 +162,9 @@ int GetDC(int hwnd)
     return display() ? 1 : 0;
 }
 
-int DeleteDC(int hdc)
+int ReleaseDC(int hwnd, int hdc)
 {
+    (void)hwnd;
     (void)hdc;
     return 1;
 }
