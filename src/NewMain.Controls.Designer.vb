@@ -33,7 +33,7 @@ Partial Class NewMain
     Friend WithEvents Label201 As System.Windows.Forms.Label
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents SysTary As System.Windows.Forms.NotifyIcon
+    Friend WithEvents SysTray As System.Windows.Forms.NotifyIcon
     Public WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents Label601 As System.Windows.Forms.Label

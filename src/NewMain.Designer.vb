@@ -50,7 +50,7 @@ Partial Class NewMain
         Me.Button2 = New System.Windows.Forms.Button
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.RadioButton203 = New System.Windows.Forms.RadioButton
-        Me.SysTary = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.SysTray = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.WebBrowser2 = New System.Windows.Forms.WebBrowser
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.PictureBox903 = New System.Windows.Forms.PictureBox
@@ -569,11 +569,11 @@ Partial Class NewMain
         Me.ToolTip1.SetToolTip(Me.RadioButton203, "鼠标按照智能设置里的设置进行按键")
         Me.RadioButton203.UseVisualStyleBackColor = False
         '
-        'SysTary
+        'SysTray
         '
-        Me.SysTary.Icon = CType(resources.GetObject("SysTary.Icon"), System.Drawing.Icon)
-        Me.SysTary.Text = "鼠标帮手"
-        Me.SysTary.Visible = True
+        Me.SysTray.Icon = CType(resources.GetObject("SysTray.Icon"), System.Drawing.Icon)
+        Me.SysTray.Text = "鼠标帮手"
+        Me.SysTray.Visible = True
         '
         'WebBrowser2
         '

@@ -134,7 +134,7 @@ Partial Public Class ProSetup
     ''' <summary>
     ''' Appends rather than replaces. With items A and B, each event adds ",A,B" to Label103.
     ''' </summary>
-    Private Sub ListBox103_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox301.TextChanged
+    Private Sub ListBox301_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox301.TextChanged
         Dim i As Integer, a As String
         For i = 0 To ListBox301.Items.Count - 1
             a = ListBox301.Items(i)
@@ -263,7 +263,7 @@ Partial Public Class ProSetup
 
     End Sub
 
-    Private Sub ComboBox403_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles ComboBox403.SelectedIndexChanged
+    Private Sub ComboBox403_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox403.SelectedIndexChanged
         Dim Name = ComboBox403.Text
         Select Case Name
             Case "最新" : ComboBox403.Tag = 0
@@ -278,21 +278,21 @@ Partial Public Class ProSetup
         ClicksList(ListOrder)
     End Sub
     ''' <summary>
-    ''' h counts ticks across calls. Enabled is cleared only after cNet returns, so a throwing cNet
-    ''' leaves the timer running to retry. After 5 failed ticks it stops without sending, and h is
-    ''' reset, so the next publish tries again.
+    ''' clickTries counts ticks across calls. Enabled is cleared only after cNet returns, so a
+    ''' throwing cNet leaves the timer running to retry. After 5 failed ticks it stops without
+    ''' sending, and clickTries is reset, so the next publish tries again.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim UpStr As String, re
-        h = h + 1
+        clickTries = clickTries + 1
         Try
-            If h < 5 Then
+            If clickTries < 5 Then
                 UpStr = ServerUrl & "/upmb.asp?act=cl&usermid=" & cUserMac & "&cli=" & NetClick
                 re = cNet(UpStr)
                 Timer2.Enabled = False
-                h = 0
+                clickTries = 0
             Else
-                h = 0
+                clickTries = 0
                 Timer2.Enabled = False
             End If
 
@@ -301,21 +301,21 @@ Partial Public Class ProSetup
         End Try
     End Sub
     ''' <summary>
-    ''' Same retry rule as Timer2_Tick, counted in the field i: at most 4 send attempts, then it
-    ''' stops and i is reset.
+    ''' Same retry rule as Timer2_Tick, counted in mbTries: at most 4 send attempts, then it stops
+    ''' and mbTries is reset.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Dim UpStr As String, re
-        i = i + 1
+        mbTries = mbTries + 1
 
         Try
-            If i < 5 Then
-                UpStr = ServerUrl & "/upmb.asp?act=mb&usermid=" & cUserMac & "&sn=" & CkeckSN() & "&mb=" & NetMB
+            If mbTries < 5 Then
+                UpStr = ServerUrl & "/upmb.asp?act=mb&usermid=" & cUserMac & "&sn=" & CheckSN() & "&mb=" & NetMB
                 re = cNet(UpStr)
                 Timer3.Enabled = False
-                i = 0
+                mbTries = 0
             Else
-                i = 0
+                mbTries = 0
                 Timer3.Enabled = False
             End If
 

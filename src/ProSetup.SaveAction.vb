@@ -236,15 +236,15 @@ Partial Public Class ProSetup
                             BBAM.MyOsVer & "," & _
                             BBAM.tUserMac & "," & _
                             BBAM.dClickid & "," & _
-                            BBAM.CkeckSN()
+                            BBAM.CheckSN()
                     ' Fields are positional and comma-joined in a fixed order, so any change to
                     ' the order changes the payload layout. '#' is turned into '$' before
                     ' URL-encoding.
                     NetClick = BBAM.UrlEncode(Replace(NetClick, "#", "$"))
 
-                    ' Publishing is only scheduled when isInernet is 1. Timer2 fires after 1000
+                    ' Publishing is only scheduled when isInternet is 1. Timer2 fires after 1000
                     ' ms, so the send happens outside this handler.
-                    If BBAM.isInernet = 1 Then
+                    If BBAM.isInternet = 1 Then
                         Timer2.Interval = 1000
                         Timer2.Enabled = True
                     End If

@@ -74,7 +74,7 @@ Public Class App
         Do Until old.IsDisposed OrElse Now > until
             Thread.Sleep(100)
         Loop
-        NORNENIA.BBAM.isInernet = 0
+        NORNENIA.BBAM.isInternet = 0
         Start()
     End Sub
 

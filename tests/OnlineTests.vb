@@ -54,25 +54,25 @@ Public Class OnlineTests
     ''' <summary>Starts the main window's online check over, as at the program's start.</summary>
     Private Shared Sub GoOnline()
         App.UI(Sub()
-                   isInernet = 0
+                   isInternet = 0
                    App.Main.Timer2.Interval = 1000
                    App.Main.Timer2.Enabled = True
                End Sub)
-        WaitFor(Function() isInernet = 1 AndAlso Not App.Main.Timer2.Enabled, "not online")
+        WaitFor(Function() isInternet = 1 AndAlso Not App.Main.Timer2.Enabled, "not online")
     End Sub
 
     <Fact>
     Public Sub StaysOfflineAndRetriesThenGoesOnlineWithAdsAndPopup()
         App.UI(Sub()
-                   isInernet = 0
+                   isInternet = 0
                    App.Main.Timer2.Interval = 1000
                    App.Main.Timer2.Enabled = True
                End Sub)
         Thread.Sleep(3000)
-        Assert.Equal({0, 1}, App.UI(Function() {isInernet, If(App.Main.Timer2.Enabled, 1, 0)}))
+        Assert.Equal({0, 1}, App.UI(Function() {isInternet, If(App.Main.Timer2.Enabled, 1, 0)}))
         Assert.False(App.UI(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")))
         Using web As New WebServer("g1,1,0")
-            WaitFor(Function() isInernet = 1 AndAlso Not App.Main.Timer2.Enabled, "not online")
+            WaitFor(Function() isInternet = 1 AndAlso Not App.Main.Timer2.Enabled, "not online")
             Assert.Equal(WebServer.Url & "/g1/ad1.asp?ver=4.0&usermid=" & cUserMac, App.UI(Function() LocWebAdv1))
             Assert.Equal(WebServer.Url & "/g1/ad2.asp?ver=4.0&usermid=" & cUserMac, App.UI(Function() LocWebAdv2))
             WaitFor(Function() NORNENIA.My.MyProject.Forms.PopAdv.Visible, "no pop-up")
