@@ -135,10 +135,9 @@ Partial Public Class ProSetup
     ''' Appends rather than replaces. With items A and B, each event adds ",A,B" to Label103.
     ''' </summary>
     Private Sub ListBox301_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox301.TextChanged
-        Dim i As Integer, a As String
+        Dim i As Integer
         For i = 0 To ListBox301.Items.Count - 1
-            a = ListBox301.Items(i)
-            Label103.Text = Label103.Text & "," & a
+            Label103.Text = Label103.Text & "," & ListBox301.Items(i)
         Next
     End Sub
 
@@ -218,8 +217,7 @@ Partial Public Class ProSetup
     End Sub
 
     Private Sub ComboBox201_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox201.SelectedIndexChanged
-        Dim Name = ComboBox201.Text
-        Select Case Name
+        Select Case ComboBox201.Text
             ' If no case matches, Tag keeps its previous value and cMouseRL gets that value.
             Case Lang(70) : ComboBox201.Tag = 0
             Case Lang(71) : ComboBox201.Tag = 1
@@ -229,8 +227,7 @@ Partial Public Class ProSetup
     End Sub
 
     Private Sub ComboBox202_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox202.SelectedIndexChanged
-        Dim Name = ComboBox202.Text
-        Select Case Name
+        Select Case ComboBox202.Text
             Case Lang(73) : ComboBox202.Tag = 0
             Case Lang(74) : ComboBox202.Tag = 1
             ' This case is a literal rather than a Lang entry, so it matches only that exact text.
@@ -264,8 +261,7 @@ Partial Public Class ProSetup
     End Sub
 
     Private Sub ComboBox403_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox403.SelectedIndexChanged
-        Dim Name = ComboBox403.Text
-        Select Case Name
+        Select Case ComboBox403.Text
             Case "最新" : ComboBox403.Tag = 0
             Case "名称" : ComboBox403.Tag = 1
             Case "小类" : ComboBox403.Tag = 2
@@ -283,12 +279,10 @@ Partial Public Class ProSetup
     ''' sending, and clickTries is reset, so the next publish tries again.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim UpStr As String, re
         clickTries = clickTries + 1
         Try
             If clickTries < 5 Then
-                UpStr = ServerUrl & "/upmb.asp?act=cl&usermid=" & cUserMac & "&cli=" & NetClick
-                re = cNet(UpStr)
+                cNet(ServerUrl & "/upmb.asp?act=cl&usermid=" & cUserMac & "&cli=" & NetClick)
                 Timer2.Enabled = False
                 clickTries = 0
             Else
@@ -305,13 +299,11 @@ Partial Public Class ProSetup
     ''' and mbTries is reset.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Dim UpStr As String, re
         mbTries = mbTries + 1
 
         Try
             If mbTries < 5 Then
-                UpStr = ServerUrl & "/upmb.asp?act=mb&usermid=" & cUserMac & "&sn=" & CheckSN() & "&mb=" & NetMB
-                re = cNet(UpStr)
+                cNet(ServerUrl & "/upmb.asp?act=mb&usermid=" & cUserMac & "&sn=" & CheckSN() & "&mb=" & NetMB)
                 Timer3.Enabled = False
                 mbTries = 0
             Else

@@ -26,19 +26,19 @@ Partial Public Class ProSetup
                 Case 0
                     ' Single quotes are doubled so a quote inside ScreenR or MyOsVer cannot end
                     ' the SQL string literal.
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by id desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(BBAM.ScreenR, "'", "''") & "' and OsVer='" & Replace(BBAM.MyOsVer, "'", "''") & "' order by id desc"
                     ComboBox403.Text = "最新"
                 Case 1
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by clickName desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(BBAM.ScreenR, "'", "''") & "' and OsVer='" & Replace(BBAM.MyOsVer, "'", "''") & "' order by clickName desc"
                     ComboBox403.Text = "名称"
                 Case 2
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by ClickSub desc, clickName desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(BBAM.ScreenR, "'", "''") & "' and OsVer='" & Replace(BBAM.MyOsVer, "'", "''") & "' order by ClickSub desc, clickName desc"
                     ComboBox403.Text = "小类"
                 Case 3
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by ClickClass desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(BBAM.ScreenR, "'", "''") & "' and OsVer='" & Replace(BBAM.MyOsVer, "'", "''") & "' order by ClickClass desc"
                     ComboBox403.Text = "大类"
                 Case 4
-                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(CStr(BBAM.ScreenR), "'", "''") & "' and OsVer='" & Replace(CStr(BBAM.MyOsVer), "'", "''") & "' order by city desc"
+                    BBAM.Sql = "Select * From BB_clicks where ScreenR='" & Replace(BBAM.ScreenR, "'", "''") & "' and OsVer='" & Replace(BBAM.MyOsVer, "'", "''") & "' order by city desc"
                     ComboBox403.Text = "地区"
             End Select
 
@@ -156,34 +156,28 @@ Partial Public Class ProSetup
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Keeps the five combos on the same index, so they act as columns of one record.
-        Me.ComboBox101.SelectedIndex() = Me.ComboBox1.SelectedIndex
-        Me.ComboBox102.SelectedIndex() = Me.ComboBox1.SelectedIndex
-        Me.ComboBox103.SelectedIndex() = Me.ComboBox1.SelectedIndex
-        Me.ComboBox104.SelectedIndex() = Me.ComboBox1.SelectedIndex
-        Me.ComboBox106.SelectedIndex() = Me.ComboBox1.SelectedIndex
+        Me.ComboBox101.SelectedIndex = Me.ComboBox1.SelectedIndex
+        Me.ComboBox102.SelectedIndex = Me.ComboBox1.SelectedIndex
+        Me.ComboBox103.SelectedIndex = Me.ComboBox1.SelectedIndex
+        Me.ComboBox104.SelectedIndex = Me.ComboBox1.SelectedIndex
+        Me.ComboBox106.SelectedIndex = Me.ComboBox1.SelectedIndex
     End Sub
 
 
     Private Sub ComboBox101_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox101.SelectedIndexChanged
 
-        Dim MyTempName As String
         Dim MyArray() As String
-        Dim iCount As Integer
-        Dim iTemp
 
-        iTemp = Me.ComboBox101.Text
         Me.cTempClicksId = Me.ComboBox101.Text
-        Label103.Text = CStr(iTemp)
+        Label103.Text = Me.ComboBox101.Text
         Me.ListBox3.Items.Clear()
         Me.ListBox301.Items.Clear()
-        MyTempName = CStr(iTemp)
         ' The text is a comma-separated list of click ids. For example, "12,7,30" gives three rows
         ' in that order. Empty text still gives one element, which shows as a placeholder.
-        MyArray = Split(MyTempName, ",")
-        iCount = UBound(MyArray)
+        MyArray = Split(Me.ComboBox101.Text, ",")
         For i As Integer = 0 To UBound(MyArray)
             Dim ClickRs As Object = CreateObject("ADODB.Recordset")
-            BBAM.Sql = "Select * From BB_Clicks where Clickid='" & Replace(CStr(MyArray(i)), "'", "''") & "'"
+            BBAM.Sql = "Select * From BB_Clicks where Clickid='" & Replace(MyArray(i), "'", "''") & "'"
             ClickRs.open(BBAM.Sql, BBAM.Conn, 1, 1)
             If Not (ClickRs.eof) Then
                 Me.ListBox3.Items.Add(ClickRs("City").value + ClickRs("ClickClass").value + ClickRs("ClickSub").value + ClickRs("clickName").value)
@@ -212,36 +206,28 @@ Partial Public Class ProSetup
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         ' Keeps the id list on the same row as the displayed action. The index is -1 when nothing
         ' is selected.
-        Me.ListBox301.SelectedIndex() = Me.ListBox3.SelectedIndex()
-        SelectedIndexId = Me.ListBox3.SelectedIndex()
+        Me.ListBox301.SelectedIndex = Me.ListBox3.SelectedIndex
+        SelectedIndexId = Me.ListBox3.SelectedIndex
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim intnum As Integer
         Dim intcolor As Integer
         Dim hDC As Integer
         Label21.Text = System.Windows.Forms.Cursor.Position.X
         Label22.Text = System.Windows.Forms.Cursor.Position.Y
-        intnum = 0
         ' Cursor.Position is in screen coordinates, so the pixel is read through the device
         ' context obtained for handle 0.
-        hDC = BBAM.GetDC(intnum)
+        hDC = BBAM.GetDC(0)
         intcolor = BBAM.GetPixel(hDC, System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
         ' GetPixel gives a COLORREF laid out as &H00BBGGRR. For example, 255 becomes pure red and
         ' shows as "#FF0000".
         TextBox24.BackColor = System.Drawing.ColorTranslator.FromWin32(intcolor)
         Me.TextBox24.Text = System.Drawing.ColorTranslator.ToHtml(TextBox24.BackColor)
-        BBAM.ReleaseDC(intnum, hDC)
-        Dim iM1, iM2, iCtrl As Integer
-        Dim i1, i2, i3 As Long
-        iM1 = 1 : iM2 = 2 : iCtrl = 17
-        i1 = GetAsyncKeyState(iM1)
-        i2 = GetAsyncKeyState(iM2)
-        i3 = GetAsyncKeyState(iCtrl)
+        BBAM.ReleaseDC(0, hDC)
         ' GetAsyncKeyState returns a signed 16-bit value. -32767 is &H8001: the key is down now
-        ' and was pressed since the previous call. Codes 1, 2 and 17 are the left button, the
-        ' right button and Ctrl, so any fresh press of these stops the sampling.
-        If i1 = -32767 Or i2 = -32767 Or i3 = -32767 Then
+        ' and was pressed since the previous call, so any fresh press of the left button, the
+        ' right button or Ctrl stops the sampling.
+        If GetAsyncKeyState(Keys.LButton) = -32767 Or GetAsyncKeyState(Keys.RButton) = -32767 Or GetAsyncKeyState(Keys.ControlKey) = -32767 Then
             Timer1.Enabled = False
         End If
     End Sub

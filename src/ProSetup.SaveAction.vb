@@ -203,21 +203,21 @@ Partial Public Class ProSetup
                     clickconn.update()
                     BBAM.dClickid = ListBox401.Text
                     '网络发布
-                    NetClick = CStr(istimes) & "," & _
-                                CStr(BBAM.dIsMove) & "," & _
-                                CStr(BBAM.dMoveType) & "," & _
-                                CStr(BBAM.dActionType) & "," & _
-                                CStr(intervtime) & "," & _
-                                CStr(x1) & "," & _
-                                CStr(y1) & "," & _
-                                CStr(isx) & "," & _
-                                CStr(isy) & "," & _
-                                CStr(xc1) & "," & _
-                                CStr(yc1) & "," & _
-                                CStr(xc2) & "," & _
-                                CStr(yc2) & "," & _
-                                CStr(xc3) & "," & _
-                                CStr(yc3) & "," & _
+                    NetClick = istimes & "," & _
+                                BBAM.dIsMove & "," & _
+                                BBAM.dMoveType & "," & _
+                                BBAM.dActionType & "," & _
+                                intervtime & "," & _
+                                x1 & "," & _
+                                y1 & "," & _
+                                isx & "," & _
+                                isy & "," & _
+                                xc1 & "," & _
+                                yc1 & "," & _
+                                xc2 & "," & _
+                                yc2 & "," & _
+                                xc3 & "," & _
+                                yc3 & "," & _
                                 scolor1 & "," & _
                                 scolor2 & "," & _
                                 scolor3 & "," & _

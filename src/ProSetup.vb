@@ -1,7 +1,6 @@
 Option Explicit On
 Imports Microsoft.Win32
 Imports System.Math
-Imports NORNENIA.CallTarget
 Imports System.Net.Dns
 Imports System.Net.Sockets
 Imports System.Threading
