@@ -65,10 +65,13 @@ Public Class WindowTests
         Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.aboutme.Visible))
         App.Run(Sub() NORNENIA.My.MyProject.Forms.aboutme.Close())
         SetupTests.Fresh()
+        ' Pressed over the settings window's 动作 box, as a hand would; after the capture the program must not hold Ctrl down.
+        CaptureTests.ClickAt(Center(Function() App.Setup().TextBox13))
         CaptureTests.Xdotool("key", "ctrl+F9")
         Assert.True(App.UI(Function() NORNENIA.My.MyProject.Forms.DoMouse.Visible))
         CaptureTests.ClickAt(New Drawing.Point(1150, 450))
         Assert.Equal("1150", App.UI(Function() App.Setup().Label21.Text))
+        Assert.Equal(Keys.None, App.UI(Function() Control.ModifierKeys))
     End Sub
 
     <Fact>

@@ -2,7 +2,7 @@
  * Only the calls the program makes, over X11 on the program's display (Xvfb here): the screen's
  * pixel colour with XGetImage, the mouse buttons and Ctrl with XQueryPointer, the pointer's moves
  * and clicks with XWarpPointer and XTest, and the hotkeys: RegisterHotKey grabs its key on the
- * display for a thread of its own, which posts WM_HOTKEY to the window when the key is pressed
+ * display for a thread of its own, which posts WM_HOTKEY to the window when the keys are released
  * (as Mono's Windows Forms takes a posted message: an X ClientMessage "_SWF_PostMessageAtom"). */
 #include <X11/Xlib.h>
 #include <X11/Xutil.h>
@@ -88,15 +88,18 @@ static void post(int i)
     XFlush(hk);
 }
 
+/* The press ends the keyboard grab it started, so the releases go where they would without it;
+ * the post waits until the hotkey's modifiers are up, as the window holds them down till then. */
 static void *hotkey_loop(void *arg)
 {
     struct pollfd p = { ConnectionNumber(hk), POLLIN, 0 };
     XEvent ev;
+    Window root, child;
+    int rx, ry, wx, wy, i, waiting[32] = { 0 };
     unsigned int mask;
-    int i;
     (void)arg;
     for (;;) {
-        poll(&p, 1, 200);
+        poll(&p, 1, 20);
         pthread_mutex_lock(&hk_lock);
         while (XPending(hk)) {
             XNextEvent(hk, &ev);
@@ -104,9 +107,19 @@ static void *hotkey_loop(void *arg)
                 continue;
             mask = ev.xkey.state & (ShiftMask | ControlMask | Mod1Mask | Mod4Mask);
             for (i = 0; i < 32; i++)
-                if (hotkeys[i].used && hotkeys[i].code == ev.xkey.keycode && hotkeys[i].mask == mask)
-                    post(i);
+                if (hotkeys[i].used && hotkeys[i].code == ev.xkey.keycode && hotkeys[i].mask == mask) {
+                    XUngrabKeyboard(hk, CurrentTime);
+                    XFlush(hk);
+                    waiting[i] = 1;
+                }
         }
+        XQueryPointer(hk, DefaultRootWindow(hk), &root, &child, &rx, &ry, &wx, &wy, &mask);
+        for (i = 0; i < 32; i++)
+            if (waiting[i] && !(mask & hotkeys[i].mask)) {
+                waiting[i] = 0;
+                if (hotkeys[i].used)
+                    post(i);
+            }
         pthread_mutex_unlock(&hk_lock);
     }
     return NULL;
