@@ -95,11 +95,11 @@ static void *hotkey_loop(void *arg)
     struct pollfd p = { ConnectionNumber(hk), POLLIN, 0 };
     XEvent ev;
     Window root, child;
-    int rx, ry, wx, wy, i, waiting[32] = { 0 };
-    unsigned int mask;
+    int rx, ry, wx, wy, i;
+    unsigned int mask, waiting = 0;
     (void)arg;
     for (;;) {
-        poll(&p, 1, 20);
+        poll(&p, 1, waiting ? 20 : 200);
         pthread_mutex_lock(&hk_lock);
         while (XPending(hk)) {
             XNextEvent(hk, &ev);
@@ -110,16 +110,18 @@ static void *hotkey_loop(void *arg)
                 if (hotkeys[i].used && hotkeys[i].code == ev.xkey.keycode && hotkeys[i].mask == mask) {
                     XUngrabKeyboard(hk, CurrentTime);
                     XFlush(hk);
-                    waiting[i] = 1;
+                    waiting |= 1u << i;
                 }
         }
-        XQueryPointer(hk, DefaultRootWindow(hk), &root, &child, &rx, &ry, &wx, &wy, &mask);
-        for (i = 0; i < 32; i++)
-            if (waiting[i] && !(mask & hotkeys[i].mask)) {
-                waiting[i] = 0;
-                if (hotkeys[i].used)
-                    post(i);
-            }
+        if (waiting) {
+            XQueryPointer(hk, DefaultRootWindow(hk), &root, &child, &rx, &ry, &wx, &wy, &mask);
+            for (i = 0; i < 32; i++)
+                if ((waiting >> i & 1) && !(mask & hotkeys[i].mask)) {
+                    waiting &= ~(1u << i);
+                    if (hotkeys[i].used)
+                        post(i);
+                }
+        }
         pthread_mutex_unlock(&hk_lock);
     }
     return NULL;
